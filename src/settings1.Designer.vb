@@ -42,7 +42,6 @@ Partial Class settings1
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Checked = Global.PC_Monitor.My.MySettings.Default.Autostart
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.PC_Monitor.My.MySettings.Default, "Autostart", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox1.Location = New System.Drawing.Point(12, 12)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(150, 17)
@@ -61,7 +60,6 @@ Partial Class settings1
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.PC_Monitor.My.MySettings.Default, "StartWindow", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Items.AddRange(New Object() {"CPU Platform", "RAM Platform", "CPU and RAM Platform"})
@@ -69,7 +67,7 @@ Partial Class settings1
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(180, 21)
         Me.ComboBox1.TabIndex = 2
-        Me.ComboBox1.Text = Global.PC_Monitor.My.MySettings.Default.StartWindow
+        Me.ComboBox1.SelectedItem = Global.PC_Monitor.My.MySettings.Default.StartWindow
         '
         'Label2
         '
@@ -82,7 +80,6 @@ Partial Class settings1
         '
         'ComboBox2
         '
-        Me.ComboBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.PC_Monitor.My.MySettings.Default, "TaskbarStyle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox2.FormattingEnabled = True
         Me.ComboBox2.Items.AddRange(New Object() {"Windows Vista", "Windows 7/8/8.1 (small)", "Windows 7/8/8.1 (normal)"})
@@ -90,7 +87,7 @@ Partial Class settings1
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(180, 21)
         Me.ComboBox2.TabIndex = 4
-        Me.ComboBox2.Text = Global.PC_Monitor.My.MySettings.Default.TaskbarStyle
+        Me.ComboBox2.SelectedItem = Global.PC_Monitor.My.MySettings.Default.TaskbarStyle
         '
         'Label3
         '

@@ -1,4 +1,17 @@
 Public Class settings1
+    ' Each choice goes into My.Settings at once, so the designer shows it again on the next start.
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        My.Settings.Autostart = CheckBox1.Checked
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        My.Settings.StartWindow = ComboBox1.SelectedItem
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        My.Settings.TaskbarStyle = ComboBox2.SelectedItem
+    End Sub
+
     ' A track bar shows its window's opacity in percent, so 80 is stored as 0.8.
     Private Sub TrackBar1_ValueChanged(sender As Object, e As EventArgs) Handles TrackBar1.ValueChanged
         My.Settings.O1 = TrackBar1.Value * 0.01

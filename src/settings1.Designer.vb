@@ -67,7 +67,7 @@ Partial Class settings1
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(180, 21)
         Me.ComboBox1.TabIndex = 2
-        Me.ComboBox1.SelectedItem = Global.PC_Monitor.My.MySettings.Default.StartWindow
+        Me.ComboBox1.SelectedIndex = Global.PC_Monitor.My.MySettings.Default.StartWindow
         '
         'Label2
         '
@@ -87,7 +87,7 @@ Partial Class settings1
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(180, 21)
         Me.ComboBox2.TabIndex = 4
-        Me.ComboBox2.SelectedItem = Global.PC_Monitor.My.MySettings.Default.TaskbarStyle
+        Me.ComboBox2.SelectedIndex = Global.PC_Monitor.My.MySettings.Default.TaskbarStyle
         '
         'Label3
         '

@@ -1,15 +1,16 @@
 Public Class settings1
-    ' Each choice goes into My.Settings at once, so the designer shows it again on the next start.
+    ' Each choice goes into My.Settings at once, so the designer shows it again on the next start. The
+    ' drop-down lists keep the index of the item chosen.
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         My.Settings.Autostart = CheckBox1.Checked
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        My.Settings.StartWindow = ComboBox1.SelectedItem
+        My.Settings.StartWindow = ComboBox1.SelectedIndex
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
-        My.Settings.TaskbarStyle = ComboBox2.SelectedItem
+        My.Settings.TaskbarStyle = ComboBox2.SelectedIndex
     End Sub
 
     ' A track bar shows its window's opacity in percent, so 80 is stored as 0.8.

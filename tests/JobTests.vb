@@ -188,8 +188,8 @@ Public Class JobTests
                  My.Forms.settings1.ComboBox1.SelectedItem = "RAM Platform"
                  My.Forms.settings1.ComboBox2.SelectedItem = "Windows Vista"
                  My.Forms.settings1.TrackBar3.Value = 45
-                 Assert.Equal({"True", "RAM Platform", "Windows Vista", "0.45"},
-                              {My.Settings.Autostart.ToString(), My.Settings.StartWindow, My.Settings.TaskbarStyle, My.Settings.O3.ToString()})
+                 Assert.Equal({"True", "1", "0", "0.45"},
+                              {My.Settings.Autostart.ToString(), My.Settings.StartWindow.ToString(), My.Settings.TaskbarStyle.ToString(), My.Settings.O3.ToString()})
                  My.Forms.settings1 = Nothing
                  Dim again = My.Forms.settings1
                  Assert.Equal({"True", "RAM Platform", "Windows Vista", "45"},

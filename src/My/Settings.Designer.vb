@@ -92,23 +92,23 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("CPU and RAM Platform")> _
-        Public Property StartWindow() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("2")> _
+        Public Property StartWindow() As Integer
             Get
-                Return CType(Me("StartWindow"), String)
+                Return CType(Me("StartWindow"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("StartWindow") = value
             End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("Windows 7/8/8.1 (normal)")> _
-        Public Property TaskbarStyle() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("2")> _
+        Public Property TaskbarStyle() As Integer
             Get
-                Return CType(Me("TaskbarStyle"), String)
+                Return CType(Me("TaskbarStyle"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("TaskbarStyle") = value
             End Set
         End Property

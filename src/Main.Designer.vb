@@ -74,8 +74,8 @@ Partial Class Main
         '
         'PerformanceCounter2
         '
-        Me.PerformanceCounter2.CategoryName = "Geheugen"
-        Me.PerformanceCounter2.CounterName = "Percentage toegewezen bytes in gebruik"
+        Me.PerformanceCounter2.CategoryName = "Memory"
+        Me.PerformanceCounter2.CounterName = "% Committed Bytes In Use"
         '
         'NotifyIcon1
         '

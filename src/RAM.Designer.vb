@@ -39,8 +39,8 @@ Partial Class RAM
         '
         'PerformanceCounter1
         '
-        Me.PerformanceCounter1.CategoryName = "Geheugen"
-        Me.PerformanceCounter1.CounterName = "Percentage toegewezen bytes in gebruik"
+        Me.PerformanceCounter1.CategoryName = "Memory"
+        Me.PerformanceCounter1.CounterName = "% Committed Bytes In Use"
         '
         'Timer1
         '

@@ -1,17 +1,17 @@
 Imports System.Threading
 Imports Microsoft.Win32
 
-' What Windows would hold for the program: the per-user Run key and the memory counter, with a
-' value chosen here.
+' What Windows would hold for the program: the per-user Run key and the memory counter, under the
+' English name that Windows takes in every display language, with a value chosen here.
 Public Class WindowsFixture
     Public Const MemoryInUse As Integer = 37
 
     Public Sub New()
         Registry.CurrentUser.CreateSubKey(RunKey).Close()
-        If Not PerformanceCounterCategory.Exists("Geheugen") Then
-            PerformanceCounterCategory.Create("Geheugen", "", PerformanceCounterCategoryType.SingleInstance, "Percentage toegewezen bytes in gebruik", "")
+        If Not PerformanceCounterCategory.Exists("Memory") Then
+            PerformanceCounterCategory.Create("Memory", "", PerformanceCounterCategoryType.SingleInstance, "% Committed Bytes In Use", "")
         End If
-        Dim counter As New PerformanceCounter("Geheugen", "Percentage toegewezen bytes in gebruik", False)
+        Dim counter As New PerformanceCounter("Memory", "% Committed Bytes In Use", False)
         counter.RawValue = MemoryInUse
     End Sub
 

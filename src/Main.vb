@@ -19,6 +19,7 @@ Public Class Main
             Dim rkApp As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             ' Passing False means no exception is raised when the value does not exist.
             rkApp.DeleteValue("PC Monitor", False)
+            rkApp.Close()
 
         End If
 
@@ -128,6 +129,7 @@ Public Class Main
 
             Dim rkApp As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             rkApp.DeleteValue("PC Monitor", False)
+            rkApp.Close()
         End If
 
     End Sub

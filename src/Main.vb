@@ -5,14 +5,14 @@ Public Class Main
         ' The autostart entry is rewritten on every start, so the checkbox state always decides
         ' whether the per-user Run key holds the "PC Monitor" value.
         If settings1.CheckBox1.Checked = True Then
-            ' On a 64-bit system the executable path points at the 32-bit Program Files folder.
+            ' Either way the entry points at the running executable, wherever it is installed.
             If System.Environment.Is64BitOperatingSystem Then
                 Dim rkApp As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-                rkApp.SetValue("PC Monitor", "C:\Program Files (x86)\SelvaVan Productions\PC Monitor\PC Monitor.exe")
+                rkApp.SetValue("PC Monitor", Application.ExecutablePath)
                 rkApp.Close()
             Else
                 Dim rkApp As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-                rkApp.SetValue("PC Monitor", "C:\Program Files\SelvaVan Productions\PC Monitor\PC Monitor.exe")
+                rkApp.SetValue("PC Monitor", Application.ExecutablePath)
                 rkApp.Close()
             End If
         Else
@@ -118,11 +118,11 @@ Public Class Main
         If settings1.CheckBox1.Checked = True Then
             If System.Environment.Is64BitOperatingSystem Then
                 Dim rkApp As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-                rkApp.SetValue("PC Monitor", "C:\Program Files (x86)\SelvaVan Productions\PC Monitor\PC Monitor.exe")
+                rkApp.SetValue("PC Monitor", Application.ExecutablePath)
                 rkApp.Close()
             Else
                 Dim rkApp As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-                rkApp.SetValue("PC Monitor", "C:\Program Files\SelvaVan Productions\PC Monitor\PC Monitor.exe")
+                rkApp.SetValue("PC Monitor", Application.ExecutablePath)
                 rkApp.Close()
             End If
         Else

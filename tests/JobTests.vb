@@ -140,7 +140,7 @@ Public Class JobTests
                      My.Forms.settings1.CheckBox1.Checked = atStart
                      My.Forms.Main.Show()
                      If atStart Then
-                         Assert.EndsWith("PC Monitor.exe", WindowsFixture.RunValue())
+                         Assert.Equal(Application.ExecutablePath, WindowsFixture.RunValue())
                      Else
                          Assert.Null(WindowsFixture.RunValue())
                      End If
@@ -149,7 +149,7 @@ Public Class JobTests
                      If atStart Then
                          Assert.Null(WindowsFixture.RunValue())
                      Else
-                         Assert.EndsWith("PC Monitor.exe", WindowsFixture.RunValue())
+                         Assert.Equal(Application.ExecutablePath, WindowsFixture.RunValue())
                      End If
                  End Sub)
         Next

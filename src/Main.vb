@@ -55,7 +55,7 @@ Public Class Main
         ProgressBar1.Value = PerformanceCounter1.NextValue
         ProgressBar2.Value = PerformanceCounter2.NextValue
     End Sub
-    Private Sub HideToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideToolStripMenuItem.Click
+    Private Sub HideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideToolStripMenuItem.Click
         ' All three bar windows are hidden, and only the Show submenu brings them back.
         Hide()
         CPU.Hide()

@@ -30,18 +30,18 @@ Public Class Main
         ' Any other selection keeps the designer height of 40 at y = 1040. Bottom minus the height
         ' puts the bar flush with the lower screen edge: on a 1080-high screen, 30 gives y = 1050.
         If settings1.ComboBox2.SelectedItem = "Windows Vista" Or settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (small)" Then
-            Me.Height = "30"
+            Me.Height = 30
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            CPU.Height = "30"
+            CPU.Height = 30
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            RAM.Height = "30"
+            RAM.Height = 30
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
         ElseIf settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (normal)" Then
-            Me.Height = "40"
+            Me.Height = 40
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            CPU.Height = "40"
+            CPU.Height = 40
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            RAM.Height = "40"
+            RAM.Height = 40
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
         End If
         ' The trackbar value is read as a percentage. For example, 80 gives an opacity of 0.8,
@@ -71,18 +71,18 @@ Public Class Main
         CPU.Width = Screen.PrimaryScreen.Bounds.Width
 
         If settings1.ComboBox2.SelectedItem = "Windows Vista" Or settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (small)" Then
-            Me.Height = "30"
+            Me.Height = 30
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            CPU.Height = "30"
+            CPU.Height = 30
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            RAM.Height = "30"
+            RAM.Height = 30
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
         ElseIf settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (normal)" Then
-            Me.Height = "40"
+            Me.Height = 40
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            CPU.Height = "40"
+            CPU.Height = 40
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            RAM.Height = "40"
+            RAM.Height = 40
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
         End If
     End Sub
@@ -94,18 +94,18 @@ Public Class Main
         RAM.Width = Screen.PrimaryScreen.Bounds.Width
 
         If settings1.ComboBox2.SelectedItem = "Windows Vista" Or settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (small)" Then
-            Me.Height = "30"
+            Me.Height = 30
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            CPU.Height = "30"
+            CPU.Height = 30
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            RAM.Height = "30"
+            RAM.Height = 30
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
         ElseIf settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (normal)" Then
-            Me.Height = "40"
+            Me.Height = 40
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            CPU.Height = "40"
+            CPU.Height = 40
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            RAM.Height = "40"
+            RAM.Height = 40
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
         End If
     End Sub
@@ -142,18 +142,18 @@ Public Class Main
         Me.Width = Screen.PrimaryScreen.Bounds.Width
 
         If settings1.ComboBox2.SelectedItem = "Windows Vista" Or settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (small)" Then
-            Me.Height = "30"
+            Me.Height = 30
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            CPU.Height = "30"
+            CPU.Height = 30
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
-            RAM.Height = "30"
+            RAM.Height = 30
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 30)
         ElseIf settings1.ComboBox2.SelectedItem = "Windows 7/8/8.1 (normal)" Then
-            Me.Height = "40"
+            Me.Height = 40
             Me.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            CPU.Height = "40"
+            CPU.Height = 40
             CPU.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
-            RAM.Height = "40"
+            RAM.Height = 40
             RAM.Location = New Point(0, Screen.PrimaryScreen.Bounds.Bottom - 40)
         End If
     End Sub
